@@ -1,4 +1,4 @@
-Public Class Form1
+Partial Public Class Form1
 
     Public Sub New()
         MyBase.New()
@@ -43,6 +43,7 @@ Public Class Form1
     End Sub
     Private w1 As System.IO.StreamWriter
     Private w2 As System.IO.StreamWriter
+    Private ImePorodice As String
 
     Private Sub btnDodjeliPrezimePorodice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDodjeliPrezimePorodice.Click
         ' Each click appends the surname again, so repeated clicks accumulate surnames in this
