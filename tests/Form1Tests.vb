@@ -33,10 +33,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub DodjeliPrezimeNamesTheFamilyAndEnablesTheMemberFields()
-        Dim f As New Form1
-        f.Show()
-        f.txtPrezime.Text = "Petrovic"
-        f.btnDodjeliPrezimePorodice.PerformClick()
+        Dim f = Porodica()
         Assert.Equal("Clanovi porodice: Petrovic", f.lblClanoviPorodice.Text)
         Assert.True(f.txtIme.Enabled AndAlso f.txtGodine.Enabled AndAlso f.btnDodaj.Enabled)
         f.Close()
