@@ -46,9 +46,7 @@ Partial Public Class Form1
     Private ImePorodice As String
 
     Private Sub btnDodjeliPrezimePorodice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDodjeliPrezimePorodice.Click
-        ' Each click appends the surname again, so repeated clicks accumulate surnames in this
-        ' label.
-        lblClanoviPorodice.Text = lblClanoviPorodice.Text & " " & txtPrezime.Text
+        lblClanoviPorodice.Text = "Clanovi porodice:" & " " & txtPrezime.Text
         btnDodaj.Enabled = True
         txtIme.Enabled = True
         txtGodine.Enabled = True
@@ -69,8 +67,13 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnIzbrišiIzabranogClana_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIzbrišiIzabranogClana.Click
-        ' Only the first selected item is removed, although the list allows multi-selection.
-        lstPregledac.Items.Remove(lstPregledac.SelectedItem)
+        ' Every selected member is removed, the last first, so the other indices stay valid.
+        Dim izabrani(lstPregledac.SelectedIndices.Count - 1) As Integer
+        lstPregledac.SelectedIndices.CopyTo(izabrani, 0)
+        Dim k As Integer
+        For k = izabrani.Length - 1 To 0 Step -1
+            lstPregledac.Items.RemoveAt(izabrani(k))
+        Next
     End Sub
 
     Private Sub mnuFileExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExit.Click

@@ -36,6 +36,11 @@ Public Class Form1Tests
         Dim f = Porodica()
         Assert.Equal("Clanovi porodice: Petrovic", f.lblClanoviPorodice.Text)
         Assert.True(f.txtIme.Enabled AndAlso f.txtGodine.Enabled AndAlso f.btnDodaj.Enabled)
+
+        ' A corrected surname replaces the one shown.
+        f.txtPrezime.Text = "Jovanovic"
+        f.btnDodjeliPrezimePorodice.PerformClick()
+        Assert.Equal("Clanovi porodice: Jovanovic", f.lblClanoviPorodice.Text)
         f.Close()
     End Sub
 
@@ -60,6 +65,12 @@ Public Class Form1Tests
         f.lstPregledac.SetSelected(1, True)
         f.btnIzbrišiIzabranogClana.PerformClick()
         Assert.Equal({"Ana 12 god.", "Mila 7 god."}, Clanovi(f.lstPregledac))
+
+        ' Every selected member leaves the list.
+        f.lstPregledac.SetSelected(0, True)
+        f.lstPregledac.SetSelected(1, True)
+        f.btnIzbrišiIzabranogClana.PerformClick()
+        Assert.Empty(f.lstPregledac.Items)
         f.Close()
     End Sub
 
