@@ -30,13 +30,7 @@ Partial Public Class Form1
 
         w2 = New System.IO.StreamWriter("...\ProgramskiFajlovi\sta.namep")
 
-        Dim l As Integer = 0
-
-        ' The condition is checked only after l becomes 1, so the surname is written exactly once.
-        Do
-            w2.WriteLine(ImePorodice)
-            l = l + 1
-        Loop While l <= 0
+        w2.WriteLine(ImePorodice)
 
         w2.Close()
 
